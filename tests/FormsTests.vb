@@ -6,7 +6,7 @@ Public Class FormsTests
     Implements IDisposable
 
     Private Const Crw As String = "HKEY_CURRENT_USER\Software\Renlanix Program\crw"
-    Private Const Explorer As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\Current Version\Policies\Explorer"
+    Private Const Explorer As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
     Private Const SystemPolicies As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System"
     Private Const SpacedSystemPolicies As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\Current Version\Policies\System"
 
@@ -97,14 +97,37 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub DisableWritesEachRestrictionUnderTheKeyWindowsReads()
+        Dim main = ShownForm1()
+        Dim machineExplorer = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\Explorer"
+        Dim storage = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\StorageDevicePolicies"
+        Dim policies = {(main.ch1, SystemPolicies, "NoDispCPL"), (main.CH2, Explorer, "NoSetTaskbar"),
+            (main.CH3, Explorer, "NoPropertiesMyComputer"), (main.CH3, machineExplorer, "NoPropertiesMyComputer"),
+            (main.CH10, Explorer, "NoToolbarsOnTaskbar"), (main.CH11, Explorer, "NoRun"),
+            (main.CH13, Explorer, "NoChangeStartMenu"), (main.CH14, Explorer, "LockTaskbar"),
+            (main.CH15, Explorer, "StartMenuLogOff"), (main.CH17, Explorer, "NoSetTaskbar"),
+            (main.CH18, Explorer, "NoLowDiskSpaceChecks"), (main.CH19, storage, "WriteProtect"),
+            (main.CH20, Explorer, "NoToolbarsOnTaskbar")}
+        For Each policy In policies
+            ClearPolicies()
+            policy.Item1.Checked = True
+            main.Disbt.PerformClick()
+            policy.Item1.Checked = False
+            Assert.Equal(1, Registry.GetValue(policy.Item2, policy.Item3, Nothing))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub EnableWritesTheTickedReversesAndShowsForm2()
         Dim main = ShownForm1()
         main.CH14.Checked = True
         main.CH16.Checked = True
+        main.CH19.Checked = True
         main.Enbt.PerformClick()
-        Assert.Equal(1, Registry.GetValue(Explorer, "LockTaskbar", Nothing))
+        Assert.Equal(0, Registry.GetValue(Explorer, "LockTaskbar", Nothing))
         Assert.Equal(1, Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarSizeMove", Nothing))
         Assert.Equal(3, Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\UsbStor", "Start", Nothing))
+        Assert.Equal(0, Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\StorageDevicePolicies", "WriteProtect", Nothing))
         Assert.True(Forms.Form2.Visible)
     End Sub
 
