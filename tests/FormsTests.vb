@@ -8,6 +8,7 @@ Public Class FormsTests
     Private Const Crw As String = "HKEY_CURRENT_USER\Software\Renlanix Program\crw"
     Private Const Explorer As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
     Private Const SystemPolicies As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System"
+    Private Const StoragePolicies As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\StorageDevicePolicies"
     Private Const SpacedSystemPolicies As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\Current Version\Policies\System"
 
     ' The subtrees that Disable and Enable write under.
@@ -100,13 +101,12 @@ Public Class FormsTests
     Public Sub DisableWritesEachRestrictionUnderTheKeyWindowsReads()
         Dim main = ShownForm1()
         Dim machineExplorer = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\Explorer"
-        Dim storage = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\StorageDevicePolicies"
         Dim policies = {(main.ch1, SystemPolicies, "NoDispCPL"), (main.CH2, Explorer, "NoSetTaskbar"),
             (main.CH3, Explorer, "NoPropertiesMyComputer"), (main.CH3, machineExplorer, "NoPropertiesMyComputer"),
             (main.CH10, Explorer, "NoToolbarsOnTaskbar"), (main.CH11, Explorer, "NoRun"),
             (main.CH13, Explorer, "NoChangeStartMenu"), (main.CH14, Explorer, "LockTaskbar"),
             (main.CH15, Explorer, "StartMenuLogOff"), (main.CH17, Explorer, "NoSetTaskbar"),
-            (main.CH18, Explorer, "NoLowDiskSpaceChecks"), (main.CH19, storage, "WriteProtect"),
+            (main.CH18, Explorer, "NoLowDiskSpaceChecks"), (main.CH19, StoragePolicies, "WriteProtect"),
             (main.CH20, Explorer, "NoToolbarsOnTaskbar")}
         For Each policy In policies
             ClearPolicies()
@@ -127,7 +127,7 @@ Public Class FormsTests
         Assert.Equal(0, Registry.GetValue(Explorer, "LockTaskbar", Nothing))
         Assert.Equal(1, Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "TaskbarSizeMove", Nothing))
         Assert.Equal(3, Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\UsbStor", "Start", Nothing))
-        Assert.Equal(0, Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\StorageDevicePolicies", "WriteProtect", Nothing))
+        Assert.Equal(0, Registry.GetValue(StoragePolicies, "WriteProtect", Nothing))
         Assert.True(Forms.Form2.Visible)
     End Sub
 
