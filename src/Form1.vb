@@ -25,7 +25,7 @@ Public Class Form1
 
         ' GetValue returns Nothing when the crw key or the user value is absent. Nothing never
         ' equals "old", so that case takes the Form4 branch.
-        Dim userValue As String = CStr(Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER" & "\" & "Software" & "\" & "Renlanix Program" & "\" & "crw", "user", Nothing))
+        Dim userValue As String = CStr(Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Renlanix Program\crw", "user", Nothing))
         If userValue = "old" Then
 
             ' Form4 refers to the VB default instance, which is created on first use.
