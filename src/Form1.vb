@@ -79,7 +79,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Disbt.Click
+    Private Sub Disbt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Disbt.Click
         ' Each ticked box has its values written. Unticked boxes are neither read nor reset, so
         ' only the ticked restrictions change. Writes run from CH22 down to ch1. Any exception,
         ' such as a denied write under HKEY_LOCAL_MACHINE, stops the rest and skips Form3, and the
@@ -131,7 +131,7 @@ Public Class Form1
     ''' reverse value. A change to one list needs the matching change in the other. Enable writes 0
     ''' rather than deleting the value.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enbt.Click
+    Private Sub Enbt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enbt.Click
         If CH22.Checked = True Then Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoNetConnectDisconnect", "0", Microsoft.Win32.RegistryValueKind.DWord)
         If CH21.Checked = True Then Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\MobilityCenter", "NoMobilityCenter", "0", Microsoft.Win32.RegistryValueKind.DWord)
         If CH20.Checked = True Then Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoToolbarsOnTaskbar", "0", Microsoft.Win32.RegistryValueKind.DWord)
