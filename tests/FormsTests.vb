@@ -101,7 +101,7 @@ Public Class FormsTests
     Public Sub DisableWritesEachRestrictionUnderTheKeyWindowsReads()
         Dim main = ShownForm1()
         Dim machineExplorer = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\Explorer"
-        Dim policies = {(main.ch1, SystemPolicies, "NoDispCPL"), (main.CH2, Explorer, "NoSetTaskbar"),
+        Dim policies As (Box As CheckBox, Key As String, Name As String)() = {(main.ch1, SystemPolicies, "NoDispCPL"), (main.CH2, Explorer, "NoSetTaskbar"),
             (main.CH3, Explorer, "NoPropertiesMyComputer"), (main.CH3, machineExplorer, "NoPropertiesMyComputer"),
             (main.CH10, Explorer, "NoToolbarsOnTaskbar"), (main.CH11, Explorer, "NoRun"),
             (main.CH13, Explorer, "NoChangeStartMenu"), (main.CH14, Explorer, "LockTaskbar"),
@@ -110,10 +110,10 @@ Public Class FormsTests
             (main.CH20, Explorer, "NoToolbarsOnTaskbar")}
         For Each policy In policies
             ClearPolicies()
-            policy.Item1.Checked = True
+            policy.Box.Checked = True
             main.Disbt.PerformClick()
-            policy.Item1.Checked = False
-            Assert.Equal(1, Registry.GetValue(policy.Item2, policy.Item3, Nothing))
+            policy.Box.Checked = False
+            Assert.Equal(1, Registry.GetValue(policy.Key, policy.Name, Nothing))
         Next
     End Sub
 
